@@ -85,12 +85,12 @@ Public Class frmMain
 
         Dim ind As Integer
 
-        ' Integer.Parse throws on empty or non-numeric text. Only indexes above the last position
-        ' are rejected here.
-        ind = Integer.Parse(Me.txtIndexForItem.Text)
+        ' Empty or non-numeric text counts as -1, so it is rejected with indexes below 0 and
+        ' above the last position.
+        If Not Integer.TryParse(Me.txtIndexForItem.Text, ind) Then ind = -1
 
         With mcolMine
-            If ind > .Count - 1 Then
+            If ind < 0 OrElse ind > .Count - 1 Then
                 MessageBox.Show("インデックスが範囲外です")
             Else
                 Me.lblItem.Text = .Item(ind).ToString
@@ -104,13 +104,13 @@ Public Class frmMain
         Dim ind As Integer
         Dim txt As String
 
-        ind = Integer.Parse(Me.txtIndexForInsert.Text)
+        If Not Integer.TryParse(Me.txtIndexForInsert.Text, ind) Then ind = -1
         txt = Me.txtInsert.Text
 
         With mcolMine
             ' The check also rejects Count itself, so nothing is appended at the end; on an empty
             ' list every index is rejected.
-            If ind > .Count - 1 Then
+            If ind < 0 OrElse ind > .Count - 1 Then
                 MessageBox.Show("インデックスが範囲外です")
             Else
                 .Insert(ind, txt)
@@ -148,10 +148,10 @@ Public Class frmMain
 
         Dim ind As Integer
 
-        ind = Integer.Parse(Me.txtIndexForRemoveAt.Text)
+        If Not Integer.TryParse(Me.txtIndexForRemoveAt.Text, ind) Then ind = -1
 
         With mcolMine
-            If ind > .Count - 1 Then
+            If ind < 0 OrElse ind > .Count - 1 Then
                 MessageBox.Show("インデックスが範囲外です")
             Else
                 .RemoveAt(ind)

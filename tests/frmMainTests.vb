@@ -162,13 +162,15 @@ Public Class frmMainTests
     End Sub
 
     <Fact>
-    Public Sub AnIndexAboveTheLastIsRejected()
+    Public Sub AnIndexOutOfRangeOrNotANumberIsRejected()
         Const OUT_OF_RANGE As String = "インデックスが範囲外です"
         Click("btnAdd")
-        Assert.Equal(OUT_OF_RANGE, MessageOf("txtIndexForItem", "4", "btnItem"))
         mfrm.Controls("txtInsert").Text = "NEW"
-        Assert.Equal(OUT_OF_RANGE, MessageOf("txtIndexForInsert", "4", "btnInsert"))
-        Assert.Equal(OUT_OF_RANGE, MessageOf("txtIndexForRemoveAt", "4", "btnRemoveAt"))
+        For Each strIndex As String In {"4", "-1", ""}
+            Assert.Equal(OUT_OF_RANGE, MessageOf("txtIndexForItem", strIndex, "btnItem"))
+            Assert.Equal(OUT_OF_RANGE, MessageOf("txtIndexForInsert", strIndex, "btnInsert"))
+            Assert.Equal(OUT_OF_RANGE, MessageOf("txtIndexForRemoveAt", strIndex, "btnRemoveAt"))
+        Next
         Assert.Equal("ABC0,ABC1,ABC2,ABC3", Listed())
     End Sub
 
