@@ -126,7 +126,7 @@ Public Class frmMain
 
     Private Sub btnIndexOf_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIndexOf.Click
 
-        Dim sinInd As Integer
+        Dim ind As Integer
         Dim txt As String
 
         txt = Me.txtIndexOf.Text
@@ -134,8 +134,8 @@ Public Class frmMain
         With mcolMine
             If .Contains(txt) Then
                 ' Finds the first match only; after Add is pressed twice, "ABC1" gives 1, not 5.
-                sinInd = mcolMine.IndexOf(Me.txtIndexOf.Text)
-                Me.lblIndexOf.Text = sinInd.ToString
+                ind = mcolMine.IndexOf(Me.txtIndexOf.Text)
+                Me.lblIndexOf.Text = ind.ToString
             Else
                 MessageBox.Show("この要素は存在しません")
             End If
